@@ -2198,6 +2198,7 @@ Partial Class Form1
         Me.Controls.Add(Me.PanelConf)
         Me.Controls.Add(Me.Panel2)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "Form1"
         Me.Text = "Laser"
         Me.PanelConnectionStatus.ResumeLayout(False)
