@@ -67,9 +67,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Returns the position of the first public property of laserActSetts that reads as True. That
-    ''' position is used directly as the ComboBoxAttivaLaser index, so it relies on the properties
-    ''' coming back in the same order scriviLaserAct writes them. It returns -2 when the loop ends
-    ''' on the last property.
+    ''' position is the ComboBoxAttivaLaser index through mapIndexByteConfigRadar, so it relies on the
+    ''' properties coming back in the same order scriviLaserAct writes them. It returns -2 when none
+    ''' of the five activation flags (bits 0-4) is set.
     ''' </summary>
     Private Function findIndexOfActivationSensor()  ' torna -2 se non trovato
         Dim v As Object
@@ -79,9 +79,9 @@ Partial Public Class Form1
         For Each info As System.Reflection.PropertyInfo In objInstance.GetType().GetProperties(
   Reflection.BindingFlags.Instance Or
   Reflection.BindingFlags.Public)
-            ' Only the first six properties are examined.
-            If i > 4 Then
-                Exit Function
+            ' Only the first five properties are examined: bit 5 is reserved.
+            If i > 3 Then
+                Return -2
             End If
             Dim nome = info.Name
             v = info.GetValue(objInstance, Nothing)
@@ -558,8 +558,9 @@ Partial Public Class Form1
         TextBoxMaxDistanza.Text = laserSetts.FMaxReadableDistanceMeters
     End Sub
     Private Sub leggiMascheraAttivazione()
+        laserActSetts.LoadParametri()
         Dim index = findIndexOfActivationSensor()
-        ComboBoxAttivaLaser.SelectedIndex = index
+        ComboBoxAttivaLaser.SelectedIndex = mapIndexByteConfigRadar(index)
 
 
     End Sub

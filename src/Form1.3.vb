@@ -37,18 +37,18 @@ Partial Public Class Form1
         'Rele 3
         val = laserSetts.Rele3RadarByteConf
         RadarRL3R.Checked = (val And &H1) <> 0
-        RadarRL3RT.Checked = (val >> 2 And &H1) <> 0
-        RadarRL3Y.Checked = (val >> 3 And &H1) <> 0
-        RadarRL3YT.Checked = (val >> 4 And &H1) <> 0
-        CheckBoxRL3DF.Checked = (val >> 5 And &H1) <> 0
+        RadarRL3RT.Checked = (val >> 1 And &H1) <> 0
+        RadarRL3Y.Checked = (val >> 2 And &H1) <> 0
+        RadarRL3YT.Checked = (val >> 3 And &H1) <> 0
+        CheckBoxRL3DF.Checked = (val >> 4 And &H1) <> 0
 
         'Buz
         val = laserSetts.EtsBuzRadarByteConf
         RadarBuzR.Checked = (val And &H1) <> 0
-        RadarBuzRT.Checked = (val >> 2 And &H1) <> 0
-        RadarBuzY.Checked = (val >> 3 And &H1) <> 0
-        RadarBuzYT.Checked = (val >> 4 And &H1) <> 0
-        CheckBoxBuzDF.Checked = (val >> 5 And &H1) <> 0
+        RadarBuzRT.Checked = (val >> 1 And &H1) <> 0
+        RadarBuzY.Checked = (val >> 2 And &H1) <> 0
+        RadarBuzYT.Checked = (val >> 3 And &H1) <> 0
+        CheckBoxBuzDF.Checked = (val >> 4 And &H1) <> 0
 
         'Luce Rossa
         val = laserSetts.EtsRedLightRadarByteConf
