@@ -8,7 +8,6 @@ Public MustInherit Class ProvaForm
 
     Protected Shared ReadOnly PortaSensore As String = Environment.GetEnvironmentVariable("LASER_PORT")
     Protected Shared ReadOnly PortaMuta As String = Environment.GetEnvironmentVariable("LASER_MUTO")
-    Protected Shared ReadOnly PortaEco As String = Environment.GetEnvironmentVariable("LASER_ECO")
     Protected f As Form1
 
     <SetUp> Public Sub Apri()
