@@ -202,10 +202,19 @@ Partial Public Class Form1
         leggiStatoRT()
     End Sub
 
+    Dim releLetti As Boolean = False
+
     Private Sub TabControl2_Enter(sender As Object, e As EventArgs) Handles TabPage1.Enter
+        ' Mono also raises Enter when the focus moves between the page's panels: read once a visit.
+        If releLetti Then Return
+        releLetti = True
         ' Polling is stopped before the relay read on this tab so the two do not run together.
         Timer2.Stop()
         BtnReadRele_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub TabPage1_Leave(sender As Object, e As EventArgs) Handles TabPage1.Leave
+        releLetti = False
     End Sub
 
     Private Sub TabControl10_Enter(sender As Object, e As EventArgs) Handles TabPage10.Enter

@@ -70,9 +70,11 @@ Public Class SensoreTests
     <Test> Public Sub IRelèNCSiScrivonoSulDispositivo()
         Connetti()
         f.TabControl2.SelectedTab = f.TabPage1
+        f.RL1NC.Focus()
         f.RL1NC.Checked = True
         f.RL2NO.Checked = True
         f.RL3NC.Checked = True
+        f.BtnWriteRele.Focus()
         f.BtnWriteRele.PerformClick()
         Assert.That(Form1.AT.RDW_Command("R07", 1009, , , , , 3000), [Is].EqualTo("5"))
     End Sub
