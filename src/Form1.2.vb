@@ -94,11 +94,6 @@ Partial Public Class Form1
             Console.WriteLine(nome & ": " & If(v Is Nothing, "Nothing", v.ToString()))
         Next
 
-        If i = laserActSetts.GetType().GetProperties().Length - 1 Then
-
-            Return -2
-        End If
-
         Return i
 
 
