@@ -426,13 +426,13 @@ Partial Public Class Form1
 
         Dim dataIn = AT.RDW_Command("R07", 1009, , , , , 3000)
 
-        If dataIn = "KO" Then
+        If dataIn = "KO" Or dataIn = "Errore-Timeout" Then
             Return
         End If
 
         ' The R07 reply is a bit mask: bit 0 = RL1, bit 1 = RL2, bit 2 = RL3, where 1 means
         ' normally closed and NO is always the complement. A reply of 5 gives RL1 and RL3 NC, with
-        ' RL2 NO. On "KO" the boxes keep their previous state.
+        ' RL2 NO. On "KO" or a timeout the boxes keep their previous state.
         RL1NC.Checked = (dataIn >> 0) And 1
         RL2NC.Checked = (dataIn >> 1) And 1
         RL3NC.Checked = (dataIn >> 2) And 1

@@ -8,6 +8,7 @@ Public MustInherit Class ProvaForm
 
     Protected Shared ReadOnly PortaSensore As String = Environment.GetEnvironmentVariable("LASER_PORT")
     Protected Shared ReadOnly PortaMuta As String = Environment.GetEnvironmentVariable("LASER_MUTO")
+    Protected Shared ReadOnly PortaSoloR00 As String = Environment.GetEnvironmentVariable("LASER_SOLO_R00")
     Protected f As Form1
 
     <SetUp> Public Sub Apri()

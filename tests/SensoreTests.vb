@@ -67,6 +67,14 @@ Public Class SensoreTests
         Assert.That(f.RL1NO.Checked And f.RL2NC.Checked And f.RL3NC.Checked)
     End Sub
 
+    <Test> Public Sub SenzaRispostaInTempoIRelèRestanoEIlPollingRiparte()
+        Connetti()
+        Form1.AT.Connessione(PortaSoloR00)
+        f.RL1NC.Checked = True
+        f.BtnReadRele.PerformClick()
+        Assert.That(f.RL1NC.Checked And f.Timer1.Enabled)
+    End Sub
+
     <Test> Public Sub IRelèNCSiScrivonoSulDispositivo()
         Connetti()
         f.TabControl2.SelectedTab = f.TabPage1
