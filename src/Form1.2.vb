@@ -483,30 +483,35 @@ Partial Public Class Form1
         Timer1.Stop()
         ButtonWriteRadar.Enabled = False
         Panel36.Enabled = False
-        ' i 4 bit più significavi (7 6 5 4) sono riservati per le configurazioni extra non pertinenti
-        If CheckBoxAvanzateRadar.Checked Then
-            ' The activation mask is saved on its own through SalvaParametri, separately from
-            ' writeParametri.
-            scriviMascheraAttivazione()
-            scriviAltezzaSoffitto()
-            scriviRangeVoltaggi()
-            scriviRangeDistanze()
-            scriviRitardoAttivazione()
-            scriviHysteresis()
-            scriviConfigurazioneUsciteAvanzate()
-            scriviStandAloneMode()
-        Else
-            scriviMascheraAttivazione()
-            scriviAltezzaSoffitto()
-            scriviConfigurazioneUscite()
-            scriviStandAloneMode()
-            scriviRitardoAttivazione()
-        End If
+        Try
+            ' i 4 bit più significavi (7 6 5 4) sono riservati per le configurazioni extra non pertinenti
+            If CheckBoxAvanzateRadar.Checked Then
+                ' The activation mask is saved on its own through SalvaParametri, separately from
+                ' writeParametri.
+                scriviMascheraAttivazione()
+                scriviAltezzaSoffitto()
+                scriviRangeVoltaggi()
+                scriviRangeDistanze()
+                scriviRitardoAttivazione()
+                scriviHysteresis()
+                scriviConfigurazioneUsciteAvanzate()
+                scriviStandAloneMode()
+            Else
+                scriviMascheraAttivazione()
+                scriviAltezzaSoffitto()
+                scriviConfigurazioneUscite()
+                scriviStandAloneMode()
+                scriviRitardoAttivazione()
+            End If
 
 
-        laserSetts.writeParametri()
-        ' ora effettua il salvataggio
-        AT.RDW_Command("L02")
+            laserSetts.writeParametri()
+            ' ora effettua il salvataggio
+            AT.RDW_Command("L02")
+        Catch ex As Exception
+            AggiornaLog(ex)
+            MsgBox("errore")
+        End Try
         Timer1.Start()
         ButtonWriteRadar.Enabled = True
         Panel36.Enabled = True

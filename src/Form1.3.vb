@@ -88,26 +88,31 @@ Partial Public Class Form1
         ' one is in progress.
         ButtonReadRadar.Enabled = False
         Panel36.Enabled = False
-        ' This must come first, because the leggi* steps that follow read from laserSetts.
-        laserSetts.loadParametri()
-        If CheckBoxAvanzateRadar.Checked Then
-            leggiConfigurazioneUsciteAvanzata()
-            leggiMascheraAttivazione()
-            leggiAltezzaSoffitto()
-            leggiRangeDistanze()
-            leggiRangeVoltaggi()
-            leggiRitardoAttivazione()
-            leggiHysteresis()
-            ' Stand-alone mode is read in both branches. Its checkbox is only visible in advanced
-            ' mode.
-            leggiStandAloneMode()
-        Else
-            leggiStandAloneMode()
-            leggiMascheraAttivazione()
-            leggiAltezzaSoffitto()
-            leggiConfigurazioneUscite()
-            leggiRitardoAttivazione()
-        End If
+        Try
+            ' This must come first, because the leggi* steps that follow read from laserSetts.
+            laserSetts.loadParametri()
+            If CheckBoxAvanzateRadar.Checked Then
+                leggiConfigurazioneUsciteAvanzata()
+                leggiMascheraAttivazione()
+                leggiAltezzaSoffitto()
+                leggiRangeDistanze()
+                leggiRangeVoltaggi()
+                leggiRitardoAttivazione()
+                leggiHysteresis()
+                ' Stand-alone mode is read in both branches. Its checkbox is only visible in advanced
+                ' mode.
+                leggiStandAloneMode()
+            Else
+                leggiStandAloneMode()
+                leggiMascheraAttivazione()
+                leggiAltezzaSoffitto()
+                leggiConfigurazioneUscite()
+                leggiRitardoAttivazione()
+            End If
+        Catch ex As Exception
+            AggiornaLog(ex)
+            MsgBox("errore")
+        End Try
 
         ' Controls and timers are restored in the reverse of the order they were stopped.
         ButtonReadRadar.Enabled = True

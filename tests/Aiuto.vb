@@ -71,9 +71,12 @@ Public MustInherit Class ProvaForm
                 Next
             End Sub
         timer.Start()
-        azione()
-        Application.DoEvents()
-        timer.Dispose()
+        Try
+            azione()
+            Application.DoEvents()
+        Finally
+            timer.Dispose()
+        End Try
         Return testi
     End Function
 End Class

@@ -122,4 +122,14 @@ Public Class RadarTests
         Assert.That(mostrati, [Is].EqualTo({"OFF", "OFF", "IP2", "IP2"}))
         Assert.That(f.GroupboxRadarError.Visible, [Is].False)
     End Sub
+
+    <Test> Public Sub UnaCasellaVuotaOUnDispositivoMutoMostranoErroreERiabilitanoIlPannello()
+        Connetti()
+        f.TextBoxAltezzaSoffitto.Text = ""
+        Assert.That(Finestre(Sub() f.ButtonWriteRadar.PerformClick()), [Is].EqualTo({"errore"}))
+        Assert.That(f.ButtonWriteRadar.Enabled And f.Panel36.Enabled And f.Timer1.Enabled)
+        Form1.AT.Connessione(PortaSoloR00)
+        Assert.That(Finestre(Sub() f.ButtonReadRadar.PerformClick()), [Is].EqualTo({"errore"}))
+        Assert.That(f.ButtonReadRadar.Enabled And f.Panel36.Enabled And f.Timer1.Enabled)
+    End Sub
 End Class
