@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents BtnDisconnetti As System.Windows.Forms.Button
     Friend WithEvents BtnConnetti As System.Windows.Forms.Button

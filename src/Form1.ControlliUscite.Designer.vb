@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TextBoxHysteresis As System.Windows.Forms.TextBox
     Friend WithEvents Label13 As System.Windows.Forms.Label

@@ -2,7 +2,6 @@ Imports System.Xml.Serialization
 Imports System.Management
 
 Partial Public Class Form1
-    Inherits Form
 
     Public Sub New()
         InitializeComponent()

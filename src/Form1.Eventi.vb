@@ -2,7 +2,6 @@ Imports System.IO.Ports
 Imports System.Management
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     'Richiesto da Progettazione Windows Form
 

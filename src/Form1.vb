@@ -2,7 +2,6 @@ Imports System.Management
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Public Shared AT As Comandi_AT
 
