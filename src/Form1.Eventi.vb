@@ -153,7 +153,7 @@ Partial Public Class Form1
         ButtonReadRadar_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub FInfo_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Keys.Menu is the Alt key. Each key press latches its own flag.
         If e.KeyCode = Keys.ControlKey Then
             Ctr = True
@@ -208,7 +208,7 @@ Partial Public Class Form1
 
     Dim releLetti As Boolean = False
 
-    Private Sub TabControl2_Enter(sender As Object, e As EventArgs) Handles TabPage1.Enter
+    Private Sub TabPage1_Enter(sender As Object, e As EventArgs) Handles TabPage1.Enter
         ' Mono also raises Enter when the focus moves between the page's panels: read once a visit.
         If releLetti Then Return
         releLetti = True
@@ -221,7 +221,7 @@ Partial Public Class Form1
         releLetti = False
     End Sub
 
-    Private Sub TabControl10_Enter(sender As Object, e As EventArgs) Handles TabPage10.Enter
+    Private Sub TabPage10_Enter(sender As Object, e As EventArgs) Handles TabPage10.Enter
         ' Polling resumes on this tab.
         Timer2.Start()
     End Sub

@@ -92,7 +92,7 @@ Public Class SensoreTests
         Connetti()
         Form1.AT.RDW_Command("W07", 1009, 3, , , , 3000)
         Dim tasti = {Keys.ControlKey, Keys.Menu, Keys.A, Keys.T}
-        Dim testi = Finestre(Sub() Array.ForEach(tasti, Sub(t) Chiama("FInfo_KeyDown", f, New KeyEventArgs(t))), "R07 1009")
+        Dim testi = Finestre(Sub() Array.ForEach(tasti, Sub(t) Chiama("Form1_KeyDown", f, New KeyEventArgs(t))), "R07 1009")
         Assert.That(testi.Last(), [Is].EqualTo("3"))
     End Sub
 End Class
