@@ -377,42 +377,35 @@ Partial Public Class Form1
 
     End Sub
     Private Sub scriviConfigurazioneUsciteAvanzate()
-        Dim RL1, RL2, RL3, EtsBuz, EtsRedLight, EtsYellowLight, EtsGreenLight As Byte
+        Dim Rele1, Rele2, Rele3, EtsBuz, EtsRedLight, EtsYellowLight, EtsGreenLight As Byte
 
-        RL1 = 0
         ' Math.Abs turns a checked box (True, which is -1 in VB) into 1, and << binds tighter than
         ' Or, so each term lands on its own bit: R=bit 0, RT=bit 1, Y=bit 2, YT=bit 3, DF=bit 4.
         ' Ticking R and Y gives 1 Or 4 = 5. Bits 5-7 are always cleared here.
-        RL1 = Math.Abs(CInt(RadarRL1R.Checked)) Or (Math.Abs(CInt(RadarRL1RT.Checked)) << 1) _
+        Rele1 = Math.Abs(CInt(RadarRL1R.Checked)) Or (Math.Abs(CInt(RadarRL1RT.Checked)) << 1) _
                     Or (Math.Abs(CInt(RadarRL1Y.Checked)) << 2) Or (Math.Abs(CInt(RadarRL1YT.Checked)) << 3) Or (Math.Abs(CInt(CheckBoxRL1DF.Checked)) << 4)
-        laserSetts.Rele1RadarByteConf = RL1
+        laserSetts.Rele1RadarByteConf = Rele1
 
-        RL2 = 0
-        RL2 = Math.Abs(CInt(RadarRL2R.Checked)) Or Math.Abs(CInt(RadarRL2RT.Checked)) << 1 _
+        Rele2 = Math.Abs(CInt(RadarRL2R.Checked)) Or Math.Abs(CInt(RadarRL2RT.Checked)) << 1 _
                     Or Math.Abs(CInt(RadarRL2Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL2YT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxRL2DF.Checked)) << 4
-        laserSetts.Rele2RadarByteConf = RL2
+        laserSetts.Rele2RadarByteConf = Rele2
 
-        RL3 = 0
-        RL3 = Math.Abs(CInt(RadarRL3R.Checked)) Or Math.Abs(CInt(RadarRL3RT.Checked)) << 1 _
+        Rele3 = Math.Abs(CInt(RadarRL3R.Checked)) Or Math.Abs(CInt(RadarRL3RT.Checked)) << 1 _
                     Or Math.Abs(CInt(RadarRL3Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL3YT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxRL3DF.Checked)) << 4
-        laserSetts.Rele3RadarByteConf = RL3
+        laserSetts.Rele3RadarByteConf = Rele3
 
-        EtsBuz = 0
         EtsBuz = Math.Abs(CInt(RadarBuzR.Checked)) Or Math.Abs(CInt(RadarBuzRT.Checked)) << 1 _
                     Or Math.Abs(CInt(RadarBuzY.Checked)) << 2 Or Math.Abs(CInt(RadarBuzYT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxBuzDF.Checked)) << 4
         laserSetts.EtsBuzRadarByteConf = EtsBuz
 
-        EtsRedLight = 0
         EtsRedLight = Math.Abs(CInt(RadarRedR.Checked)) Or Math.Abs(CInt(RadarRedRT.Checked)) << 1 _
                                     Or Math.Abs(CInt(RadarRedY.Checked)) << 2 Or Math.Abs(CInt(RadarRedYT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxRLightDF.Checked)) << 4
         laserSetts.EtsRedLightRadarByteConf = EtsRedLight
 
-        EtsYellowLight = 0
         EtsYellowLight = Math.Abs(CInt(RadarYellowR.Checked)) Or Math.Abs(CInt(RadarYellowRT.Checked)) << 1 _
                                            Or Math.Abs(CInt(RadarYellowY.Checked)) << 2 Or Math.Abs(CInt(RadarYellowYT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxYLightDF.Checked)) << 4
         laserSetts.EtsYellowLightRadarByteConf = EtsYellowLight
 
-        EtsGreenLight = 0
         EtsGreenLight = Math.Abs(CInt(RadarGreenR.Checked)) Or Math.Abs(CInt(RadarGreenRT.Checked)) << 1 _
                                      Or Math.Abs(CInt(RadarGreenY.Checked)) << 2 Or Math.Abs(CInt(RadarGreenYT.Checked)) << 3 Or Math.Abs(CInt(CheckBoxGlightDF.Checked)) << 4
 
