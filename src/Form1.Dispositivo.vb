@@ -73,9 +73,8 @@ Partial Public Class Form1
     Private Function findIndexOfActivationSensor()  ' torna -2 se non trovato
         Dim v As Object
 
-        Dim objInstance = laserActSetts
         Dim i As Integer = -1
-        For Each info As System.Reflection.PropertyInfo In objInstance.GetType().GetProperties(
+        For Each info As System.Reflection.PropertyInfo In laserActSetts.GetType().GetProperties(
   Reflection.BindingFlags.Instance Or
   Reflection.BindingFlags.Public)
             ' Only the first five properties are examined: bit 5 is reserved.
@@ -83,7 +82,7 @@ Partial Public Class Form1
                 Return -2
             End If
             Dim nome = info.Name
-            v = info.GetValue(objInstance, Nothing)
+            v = info.GetValue(laserActSetts, Nothing)
             i += 1
             Dim result As Boolean
             Boolean.TryParse(v.ToString(), result)
@@ -126,12 +125,12 @@ Partial Public Class Form1
         ' Connessione signals failure with "KO".
         If AT.Connessione(com) = "KO" Then
 
-            LabelConnected.ForeColor = Color.FromName("DarkRed")
+            LabelConnected.ForeColor = Color.DarkRed
             LabelConnected.Text = "Disconnected"
             MsgBox("errore")
         Else
             bConnected = True
-            LabelConnected.ForeColor = Color.FromName("DarkGreen")
+            LabelConnected.ForeColor = Color.DarkGreen
             LabelConnected.Text = "Connected"
 
             ButtonReadRadar_Click(Nothing, Nothing)
@@ -155,7 +154,7 @@ Partial Public Class Form1
 
         AT.DisconnessioneDispositivo()
 
-        LabelConnected.ForeColor = Color.FromName("DarkRed")
+        LabelConnected.ForeColor = Color.DarkRed
         LabelConnected.Text = "Disconnected"
         bConnected = False
 
@@ -238,8 +237,7 @@ Partial Public Class Form1
 
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.Click
 
-        Dim infoForm As Object = FInfo
-        infoForm.Show()
+        FInfo.Show()
     End Sub
 
     Private Sub PictureBoxAt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBoxAt.Click
@@ -372,8 +370,7 @@ Partial Public Class Form1
     End Sub
     Private Sub leggiStandAloneMode()
         ' Only a stored 1 ticks the box. Any other value unticks it.
-        Dim value = IIf(laserSetts.StandAloneMode = 1, True, False)
-        CbStandAloneMode.Checked = value
+        CbStandAloneMode.Checked = laserSetts.StandAloneMode = 1
 
     End Sub
     Private Sub scriviConfigurazioneUsciteAvanzate()
@@ -438,7 +435,7 @@ Partial Public Class Form1
     Sub writeRLInvert()
 
         ' This is the inverse of readRLInvert. RL1 and RL3 NC encode as 1 Or 4 = 5.
-        Dim dataOut = 0 Or IIf(RL1NC.Checked, 1, 0) << 0 Or IIf(RL2NC.Checked, 1, 0) << 1 Or IIf(RL3NC.Checked, 1, 0) << 2
+        Dim dataOut = IIf(RL1NC.Checked, 1, 0) << 0 Or IIf(RL2NC.Checked, 1, 0) << 1 Or IIf(RL3NC.Checked, 1, 0) << 2
         AT.RDW_Command("W07", 1009, dataOut, , , , 3000)
 
 
@@ -524,7 +521,7 @@ Partial Public Class Form1
             Else
                 Dim valoreRT As String = arrayIn(2)
                 TextBoxRT.Text = valoreRT
-                CbDentro.Checked = IIf(dataIn.Split("|")(1) = 1, True, False)
+                CbDentro.Checked = arrayIn(1) = 1
                 Timer2.Start()
 
             End If
