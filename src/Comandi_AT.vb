@@ -39,7 +39,7 @@ Public Class Comandi_AT
     ''' Sends comando, indirizzo and valore, the empty ones left out, separated by single spaces
     ''' and ended by CR LF, and returns the reply line. With decimale (R09/W09) the value goes out
     ''' with a "." and the reply comes back with the current culture's decimal separator. The
-    ''' fourth, sixth and eighth arguments are taken as the callers pass them and not used.
+    ''' fourth, sixth and eighth arguments are not used.
     ''' Returns "Errore-Timeout" when no reply comes within timeout ms, and "KO" when no port is
     ''' open or the exchange fails.
     ''' </summary>

@@ -413,7 +413,7 @@ Partial Public Class Form1
 
     Sub readRLInvert()
 
-        Dim dataIn = AT.RDW_Command("R07", 1009, , , , , 3000)
+        Dim dataIn = AT.RDW_Command("R07", 1009)
 
         If dataIn = "KO" Or dataIn = "Errore-Timeout" Then
             Return
@@ -436,7 +436,7 @@ Partial Public Class Form1
 
         ' This is the inverse of readRLInvert. RL1 and RL3 NC encode as 1 Or 4 = 5.
         Dim dataOut = IIf(RL1NC.Checked, 1, 0) << 0 Or IIf(RL2NC.Checked, 1, 0) << 1 Or IIf(RL3NC.Checked, 1, 0) << 2
-        AT.RDW_Command("W07", 1009, dataOut, , , , 3000)
+        AT.RDW_Command("W07", 1009, dataOut)
 
 
     End Sub

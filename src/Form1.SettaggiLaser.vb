@@ -90,7 +90,7 @@ Partial Public Class Form1
         Public Sub LoadParametri()
             ' The raw reply is stored in StringaByteConf before parsing, so it stays set even when
             ' the parse fails.
-            Me.StringaByteConf = AT.RDW_Command("R07 2521", "", "", False, False, "", 3000, -1)
+            Me.StringaByteConf = AT.RDW_Command("R07 2521")
             Dim stringa As String = Me.StringaByteConf
             ' Bits 0 to 5 of the reply map in order to optionOn, IP1, IP2, IN1, IN2 and
             ' LaserInOut, and higher bits are ignored. A non-numeric reply makes CLng throw, and
@@ -110,7 +110,7 @@ Partial Public Class Form1
                 ' Bit 5 is read again from the device and written back unchanged, so the local
                 ' LaserInOut value is never sent. If this read or its parse throws, nothing is
                 ' written and the exception is only logged.
-                reserved = CBool((CLng(AT.RDW_Command("R07 2521", "", "", False, False, "", 3000, -1)) >> 5) And 1)
+                reserved = CBool((CLng(AT.RDW_Command("R07 2521")) >> 5) And 1)
                 ' CInt of a Boolean gives -1 for True, so Math.Abs turns it into 1. Without it, a
                 ' shifted -1 would set every higher bit as well. Example: optionOn and IN1 true
                 ' with bit 5 set give 1 + 8 + 32 = 41, which is written as "W07 2521 41".
@@ -121,9 +121,9 @@ Partial Public Class Form1
                        Math.Abs(CInt(_IN2)) << 4 Or _
                        Math.Abs(CInt(reserved)) << 5
                 _stringa = CStr(dato)
-                AT.RDW_Command("W07 2521 " & _stringa, "", "", False, False, "", 3000, -1)
+                AT.RDW_Command("W07 2521 " & _stringa)
                 ' L02 is sent only after the write call returned without an exception.
-                AT.RDW_Command("L02", "", "", False, False, "", 3000, -1)
+                AT.RDW_Command("L02")
             Catch ex As Exception
                 FunzioniVarie.AggiornaLog(ex)
             End Try
@@ -143,7 +143,7 @@ Partial Public Class Form1
                 ' returned from cache. A non-numeric reply throws InvalidCastException to the
                 ' caller. The result is rounded to two decimals, so 4.567 becomes 4.57.
                 _fRoofHeightMeters = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                    "2500", "", False, True, "", 3000, -1)), 2)
+                                                    "2500", decimale:=True)), 2)
                 Return _fRoofHeightMeters
             End Get
             Set(value As Single)
@@ -151,7 +151,7 @@ Partial Public Class Form1
                 ' culture, so the decimal separator sent follows the Windows regional settings,
                 ' and CSng parses the reply the same way.
                 _fRoofHeightMeters = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                    "2500", CStr(value), False, True, "", 3000, -1)), 2)
+                                                    "2500", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -159,12 +159,12 @@ Partial Public Class Form1
         Public Property FRoofHeightMeters2() As Single
             Get
                 _fRoofHeightMeters2 = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                    "2526", "", False, True, "", 3000, -1)), 2)
+                                                    "2526", decimale:=True)), 2)
                 Return _fRoofHeightMeters2
             End Get
             Set(value As Single)
                 _fRoofHeightMeters2 = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                    "2526", CStr(value), False, True, "", 3000, -1)), 2)
+                                                    "2526", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -172,12 +172,12 @@ Partial Public Class Form1
         Public Property FRoofHeightMeters3() As Single
             Get
                 _fRoofHeightMeters3 = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                    "2530", "", False, True, "", 3000, -1)), 2)
+                                                    "2530", decimale:=True)), 2)
                 Return _fRoofHeightMeters3
             End Get
             Set(value As Single)
                 _fRoofHeightMeters3 = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                    "2530", CStr(value), False, True, "", 3000, -1)), 2)
+                                                    "2530", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -185,26 +185,26 @@ Partial Public Class Form1
         Public Property FRoofHeightMeters4() As Single
             Get
                 _fRoofHeightMeters4 = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                    "2534", "", False, True, "", 3000, -1)), 2)
+                                                    "2534", decimale:=True)), 2)
                 Return _fRoofHeightMeters4
             End Get
             Set(value As Single)
                 _fRoofHeightMeters4 = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                    "2534", CStr(value), False, True, "", 3000, -1)), 2)
+                                                    "2534", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
         Dim _standAloneMode As Integer
         Public Property StandAloneMode() As Integer
             Get
-                _standAloneMode = CInt(AT.RDW_Command("R07 " & standAloneModeLocation, "", "", False, False, "", 3000, -1))
+                _standAloneMode = CInt(AT.RDW_Command("R07 " & standAloneModeLocation))
                 Return _standAloneMode
             End Get
             Set(value As Integer)
                 ' Address and value go inside the command string, separated by spaces, unlike the
                 ' float properties that pass them as separate arguments. There is no handler, so a
                 ' non-numeric reply throws.
-                _standAloneMode = CInt(AT.RDW_Command("W07 " & standAloneModeLocation & " " & value, "", "", False, False, "", 3000, -1))
+                _standAloneMode = CInt(AT.RDW_Command("W07 " & standAloneModeLocation & " " & value))
             End Set
         End Property
 
@@ -212,12 +212,12 @@ Partial Public Class Form1
         Public Property FMinReadableDistanceMeters() As Single
             Get
                 _fMinReadableDistanceMeters = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                         "2504", "", False, True, "", 3000, -1)), 2)
+                                                         "2504", decimale:=True)), 2)
                 Return _fMinReadableDistanceMeters
             End Get
             Set(value As Single)
                 _fMinReadableDistanceMeters = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                         "2504", CStr(value), False, True, "", 3000, -1)), 2)
+                                                         "2504", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -225,12 +225,12 @@ Partial Public Class Form1
         Public Property FMaxReadableDistanceMeters() As Single
             Get
                 _fMaxReadableDistanceMeters = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                         "2508", "", False, True, "", 3000, -1)), 2)
+                                                         "2508", decimale:=True)), 2)
                 Return _fMaxReadableDistanceMeters
             End Get
             Set(value As Single)
                 _fMaxReadableDistanceMeters = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                         "2508", CStr(value), False, True, "", 3000, -1)), 2)
+                                                         "2508", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -238,12 +238,12 @@ Partial Public Class Form1
         Public Property FInputMinVoltage() As Single
             Get
                 _fInputMinVoltage = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                         "2512", "", False, True, "", 3000, -1)), 2)
+                                                         "2512", decimale:=True)), 2)
                 Return _fInputMinVoltage
             End Get
             Set(value As Single)
                 _fInputMinVoltage = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                         "2512", CStr(value), False, True, "", 3000, -1)), 2)
+                                                         "2512", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -251,12 +251,12 @@ Partial Public Class Form1
         Public Property FInputMaxVoltage() As Single
             Get
                 _fInputMaxVoltage = Math.Round(CSng(AT.RDW_Command("R09", _
-                                                         "2516", "", False, True, "", 3000, -1)), 2)
+                                                         "2516", decimale:=True)), 2)
                 Return _fInputMaxVoltage
             End Get
             Set(value As Single)
                 _fInputMaxVoltage = Math.Round(CSng(AT.RDW_Command("W09", _
-                                                         "2516", CStr(value), False, True, "", 3000, -1)), 2)
+                                                         "2516", CStr(value), decimale:=True)), 2)
             End Set
         End Property
 
@@ -266,8 +266,7 @@ Partial Public Class Form1
                 Try
                     ' The device works in milliseconds and the property in seconds, so a reply of
                     ' 1500 reads as 1.5.
-                    _uiStatusDeactivateChangeTimeMillis = CDbl(AT.RDW_Command("R08", "2526", "", _
-                                                          False, False, "", 3000, -1)) / 1000
+                    _uiStatusDeactivateChangeTimeMillis = CDbl(AT.RDW_Command("R08", "2526")) / 1000
                     Return _uiStatusDeactivateChangeTimeMillis
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
@@ -280,8 +279,7 @@ Partial Public Class Form1
                 Try
                     ' Seconds are sent as milliseconds, so 0.25 goes out as 250. Failures are only
                     ' logged, and the caller is not told the write failed.
-                    _uiStatusDeactivateChangeTimeMillis = CDbl(AT.RDW_Command("W08", "2526", CStr(value * 1000), _
-                                                          False, False, "", 3000, -1))
+                    _uiStatusDeactivateChangeTimeMillis = CDbl(AT.RDW_Command("W08", "2526", CStr(value * 1000)))
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
                 End Try
@@ -293,11 +291,9 @@ Partial Public Class Form1
         Public Property RitardoAttivazione() As Double
             Get
                 Try
-                    Dim temp As String
                     ' Uses the same millisecond to second conversion and the same return of 0 on
                     ' failure as RitardoDisattivazione.
-                    temp = AT.RDW_Command("R08", "2522", "", False, False, "", 3000, -1)
-                    _uiStatusChangeTimeMillis = CDbl(temp) / 1000
+                    _uiStatusChangeTimeMillis = CDbl(AT.RDW_Command("R08", "2522")) / 1000
                     Return _uiStatusChangeTimeMillis
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
@@ -306,8 +302,7 @@ Partial Public Class Form1
             End Get
             Set(value As Double)
                 Try
-                    _uiStatusChangeTimeMillis = CDbl(AT.RDW_Command("W08", "2522", CStr(value * 1000), _
-                                                          False, False, "", 3000, -1))
+                    _uiStatusChangeTimeMillis = CDbl(AT.RDW_Command("W08", "2522", CStr(value * 1000)))
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
                 End Try
@@ -320,7 +315,7 @@ Partial Public Class Form1
                 Try
                     ' CInt rounds a fractional reply to the nearest even integer, so 2.5 becomes
                     ' 2. Failures are logged and return 0.
-                    _ucHysteresisCentimeters = CInt(AT.RDW_Command("R07", "2520", "", False, False, "", 3000, -1))
+                    _ucHysteresisCentimeters = CInt(AT.RDW_Command("R07", "2520"))
                     Return _ucHysteresisCentimeters
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
@@ -329,7 +324,7 @@ Partial Public Class Form1
             End Get
             Set(value As Integer)
                 Try
-                    _ucHysteresisCentimeters = CInt(AT.RDW_Command("W07", "2520", CStr(value), False, False, "", 3000, -1))
+                    _ucHysteresisCentimeters = CInt(AT.RDW_Command("W07", "2520", CStr(value)))
                 Catch ex As Exception
                     FunzioniVarie.AggiornaLog(ex)
                 End Try
@@ -424,25 +419,25 @@ Partial Public Class Form1
             ' The relay and light configurations sit four addresses apart, from 2401 to 2425.
             ' There is no handler, so a failing read stops the sequence: earlier fields hold new
             ' values and later ones keep the old ones.
-            _rele1RadarByteConf = CUInt(AT.RDW_Command("R08", "2401", "", False, False, "", 3000, -1))
-            _rele2RadarByteConf = CUInt(AT.RDW_Command("R08", "2405", "", False, False, "", 3000, -1))
-            _rele3RadarByteConf = CUInt(AT.RDW_Command("R08", "2409", "", False, False, "", 3000, -1))
-            _etsBuzRadarByteConf = CUInt(AT.RDW_Command("R08", "2413", "", False, False, "", 3000, -1))
-            _etsRedLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2417", "", False, False, "", 3000, -1))
-            _etsYellowLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2421", "", False, False, "", 3000, -1))
-            _etsGreenLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2425", "", False, False, "", 3000, -1))
+            _rele1RadarByteConf = CUInt(AT.RDW_Command("R08", "2401"))
+            _rele2RadarByteConf = CUInt(AT.RDW_Command("R08", "2405"))
+            _rele3RadarByteConf = CUInt(AT.RDW_Command("R08", "2409"))
+            _etsBuzRadarByteConf = CUInt(AT.RDW_Command("R08", "2413"))
+            _etsRedLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2417"))
+            _etsYellowLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2421"))
+            _etsGreenLightRadarByteConf = CUInt(AT.RDW_Command("R08", "2425"))
         End Sub
 
         Public Sub writeParametri()
             ' Values are written one at a time in this order. If one write throws, only the
             ' earlier addresses on the device have been updated.
-            AT.RDW_Command("W08", "2401", CStr(_rele1RadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2405", CStr(_rele2RadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2409", CStr(_rele3RadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2413", CStr(_etsBuzRadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2417", CStr(_etsRedLightRadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2421", CStr(_etsYellowLightRadarByteConf), False, False, "", 3000, -1)
-            AT.RDW_Command("W08", "2425", CStr(_etsGreenLightRadarByteConf), False, False, "", 3000, -1)
+            AT.RDW_Command("W08", "2401", CStr(_rele1RadarByteConf))
+            AT.RDW_Command("W08", "2405", CStr(_rele2RadarByteConf))
+            AT.RDW_Command("W08", "2409", CStr(_rele3RadarByteConf))
+            AT.RDW_Command("W08", "2413", CStr(_etsBuzRadarByteConf))
+            AT.RDW_Command("W08", "2417", CStr(_etsRedLightRadarByteConf))
+            AT.RDW_Command("W08", "2421", CStr(_etsYellowLightRadarByteConf))
+            AT.RDW_Command("W08", "2425", CStr(_etsGreenLightRadarByteConf))
         End Sub
     End Class
 
