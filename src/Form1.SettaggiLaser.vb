@@ -7,18 +7,18 @@ Partial Public Class Form1
     ''' reads False until LoadParametri runs.
     ''' </summary>
     Public Class profiloAttivazioneLaser
-        Private _optionOn As Object = False
-        Private _IP1 As Object = False
-        Private _IP2 As Object = False
-        Private _IN1 As Object = False
-        Private _IN2 As Object = False
+        Private _optionOn As Boolean
+        Private _IP1 As Boolean
+        Private _IP2 As Boolean
+        Private _IN1 As Boolean
+        Private _IN2 As Boolean
         Private _LaserInOut As Object = False
         Private numero As Integer
         Public _stringa As String
 
         Public Property optionOn As Boolean
             Get
-                Return CBool(_optionOn)
+                Return _optionOn
             End Get
             Set(value As Boolean)
                 _optionOn = value
@@ -27,7 +27,7 @@ Partial Public Class Form1
 
         Public Property IP1 As Boolean
             Get
-                Return CBool(_IP1)
+                Return _IP1
             End Get
             Set(value As Boolean)
                 _IP1 = value
@@ -36,7 +36,7 @@ Partial Public Class Form1
 
         Public Property IP2 As Boolean
             Get
-                Return CBool(_IP2)
+                Return _IP2
             End Get
             Set(value As Boolean)
                 _IP2 = value
@@ -45,7 +45,7 @@ Partial Public Class Form1
 
         Public Property IN1 As Boolean
             Get
-                Return CBool(_IN1)
+                Return _IN1
             End Get
             Set(value As Boolean)
                 _IN1 = value
@@ -54,7 +54,7 @@ Partial Public Class Form1
 
         Public Property IN2 As Boolean
             Get
-                Return CBool(_IN2)
+                Return _IN2
             End Get
             Set(value As Boolean)
                 _IN2 = value
