@@ -10,7 +10,7 @@
 Module Sensore
 
     Private ReadOnly memoria(65535) As Byte
-    Private ReadOnly inglese As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+    Private ReadOnly invariante As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
     Private fileLive As String = ""
 
     Sub Main(ByVal args As String())
@@ -57,7 +57,7 @@ Module Sensore
             Case "08"
                 Return BitConverter.ToUInt32(memoria, indirizzo).ToString()
             Case Else
-                Return BitConverter.ToSingle(memoria, indirizzo).ToString(inglese)
+                Return BitConverter.ToSingle(memoria, indirizzo).ToString(invariante)
         End Select
     End Function
 
@@ -68,7 +68,7 @@ Module Sensore
             dati = {byteDato}
         ElseIf comando = "W08" AndAlso UInteger.TryParse(testo, intero) Then
             dati = BitConverter.GetBytes(intero)
-        ElseIf comando = "W09" AndAlso Single.TryParse(testo, Globalization.NumberStyles.Float, inglese, decimale) Then
+        ElseIf comando = "W09" AndAlso Single.TryParse(testo, Globalization.NumberStyles.Float, invariante, decimale) Then
             dati = BitConverter.GetBytes(decimale)
         Else
             Return False
