@@ -16,20 +16,20 @@ Public Class ComandiATTests
 
     <Test> Public Sub LaRigaLasciaFuoriIVuotiESeparaConUnoSpazio()
         Assert.That(at.Connessione(Environment.GetEnvironmentVariable("LASER_ECO")), [Is].EqualTo("OK"))
-        Assert.That(at.RDW_Command("W07", 1009, 5, , , , 3000), [Is].EqualTo("W07 1009 5"))
-        Assert.That(at.RDW_Command("R07 2521", "", "", False, False, "", 3000, -1), [Is].EqualTo("R07 2521"))
+        Assert.That(at.RDW_Command("W07", 1009, 5), [Is].EqualTo("W07 1009 5"))
+        Assert.That(at.RDW_Command("R07 2521", "", ""), [Is].EqualTo("R07 2521"))
     End Sub
 
     <Test> Public Sub SenzaRispostaInTempoTornaErroreTimeout()
         at.Connessione(Environment.GetEnvironmentVariable("LASER_ECO"))
-        Assert.That(at.RDW_Command("R00", , , , , , 200), [Is].EqualTo("Errore-Timeout"))
+        Assert.That(at.RDW_Command("R00", timeout:=200), [Is].EqualTo("Errore-Timeout"))
     End Sub
 
     <Test> Public Sub IDecimaliEsconoColPuntoETornanoConLaVirgola()
         at.Connessione(Environment.GetEnvironmentVariable("LASER_PORT"))
-        Assert.That(at.RDW_Command("W09", "2504", "1,25", False, True, "", 3000, -1), [Is].EqualTo("1,25"))
-        Assert.That(at.RDW_Command("R09", "2504", "", False, True, "", 3000, -1), [Is].EqualTo("1,25"))
-        Assert.That(at.RDW_Command("W08", "2401", "1,25", False, False, "", 3000, -1), [Is].EqualTo("KO"))
+        Assert.That(at.RDW_Command("W09", "2504", "1,25", decimale:=True), [Is].EqualTo("1,25"))
+        Assert.That(at.RDW_Command("R09", "2504", decimale:=True), [Is].EqualTo("1,25"))
+        Assert.That(at.RDW_Command("W08", "2401", "1,25"), [Is].EqualTo("KO"))
     End Sub
 
     <Test> Public Sub SenzaPortaApertaTornaKO()

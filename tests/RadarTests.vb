@@ -6,11 +6,11 @@ Public Class RadarTests
     Inherits ProvaForm
 
     Private Shared Function Leggi(ByVal comando As String, ByVal indirizzo As String) As String
-        Return Form1.AT.RDW_Command(comando, indirizzo, "", False, comando = "R09", "", 3000, -1)
+        Return Form1.AT.RDW_Command(comando, indirizzo, decimale:=comando = "R09")
     End Function
 
     Private Shared Sub Scrivi(ByVal comando As String, ByVal indirizzo As String, ByVal valore As String)
-        Form1.AT.RDW_Command(comando, indirizzo, valore, False, comando = "W09", "", 3000, -1)
+        Form1.AT.RDW_Command(comando, indirizzo, valore, decimale:=comando = "W09")
     End Sub
 
     '''<summary>The 35 boxes of the advanced output matrix, R/RT/Y/YT/DF of the 7 outputs.</summary>

@@ -7,7 +7,7 @@ Public Class SensoreTests
 
     <Test> Public Sub ConnettersiMostraLInfoELeImpostazioniDelDispositivo()
         Connetti()
-        Form1.AT.RDW_Command("W09", "2500", "1,75", False, True, "", 3000, -1)
+        Form1.AT.RDW_Command("W09", "2500", "1,75", decimale:=True)
         Riconnetti()
         Assert.That(f.LabelConnected.Text, [Is].EqualTo("Connected"))
         Assert.That(f.LabelConnected.ForeColor.Name, [Is].EqualTo("DarkGreen"))
@@ -61,7 +61,7 @@ Public Class SensoreTests
 
     <Test> Public Sub IRelèNCSiLeggonoDalDispositivo()
         Connetti()
-        Form1.AT.RDW_Command("W07", 1009, 6, , , , 3000)
+        Form1.AT.RDW_Command("W07", 1009, 6)
         f.TabControl2.SelectedTab = f.TabPage1
         f.BtnReadRele.PerformClick()
         Assert.That(f.RL1NO.Checked And f.RL2NC.Checked And f.RL3NC.Checked)
@@ -84,13 +84,13 @@ Public Class SensoreTests
         f.RL3NC.Checked = True
         f.BtnWriteRele.Focus()
         f.BtnWriteRele.PerformClick()
-        Assert.That(Form1.AT.RDW_Command("R07", 1009, , , , , 3000), [Is].EqualTo("5"))
+        Assert.That(Form1.AT.RDW_Command("R07", 1009), [Is].EqualTo("5"))
     End Sub
 
     <Test> Public Sub IlComandoATMostraLaRispostaOChiedeLaConnessione()
         Assert.That(Finestre(Sub() Chiama("PictureBoxAt_Click", f.PictureBoxAt)), [Is].EqualTo({"No devices connected"}))
         Connetti()
-        Form1.AT.RDW_Command("W07", 1009, 3, , , , 3000)
+        Form1.AT.RDW_Command("W07", 1009, 3)
         Dim tasti = {Keys.ControlKey, Keys.Menu, Keys.A, Keys.T}
         Dim testi = Finestre(Sub() Array.ForEach(tasti, Sub(t) Chiama("Form1_KeyDown", f, New KeyEventArgs(t))), "R07 1009")
         Assert.That(testi.Last(), [Is].EqualTo("3"))
