@@ -148,8 +148,8 @@ Partial Public Class Form1
             End Get
             Set(value As Single)
                 ' The field keeps the device reply, not value. CStr formats with the current
-                ' culture, so the decimal separator sent follows the Windows regional settings,
-                ' and CSng parses the reply the same way.
+                ' culture; RDW_Command sends its decimal separator as "." and turns the reply's
+                ' "." back into it, so CSng parses the reply in the same culture.
                 _fRoofHeightMeters = Math.Round(CSng(AT.RDW_Command("W09", _
                                                     "2500", CStr(value), decimale:=True)), 2)
             End Set
